@@ -351,6 +351,24 @@ Partial Module Module1
         End If
         Return HandIndex(BotNo + 1)(n)
     End Function
+    ''' <summary>
+    ''' Picks the held card with the lowest card number: SelectCard orders the accusations by the
+    ''' revealed numbers, and the first chip on the culprit earns the extra point. Returns its
+    ''' 1-based position in HandIndex(BotNo + 1).
+    ''' </summary>
+    Private Function AI_SelectNo(BotNo As Integer) As Integer          'カード№が最小の状況カードを公開
+        Dim Min As Integer = 99
+        Dim Card As SituationInfo
+        Dim RtnVar As Integer
+        For Num As Integer = 0 To HandIndex(BotNo + 1).Count - 1
+            Card = PlayerHand(BotNo + 1, HandIndex(BotNo + 1)(Num))
+            If Situation(Card.Witness, Card.Identity).CardNo < Min Then
+                Min = Situation(Card.Witness, Card.Identity).CardNo
+                RtnVar = Num + 1
+            End If
+        Next
+        Return RtnVar
+    End Function
     Private Sub DrawSeq(OpenCard As PictureBox, Seq As Integer) '公開順序を描画
         ' Draws onto the PictureBox's current image in place.
         Dim gh As Graphics = Graphics.FromImage(OpenCard.Image)
@@ -548,6 +566,97 @@ Partial Module Module1
             BotAccuse = AI_Accuse(BotNo, Exclude)　                        '状況判断モードその1　アタッチメントナンバー
             PlayerChip(BotNo + 1, BotAccuse.Chip) = 0                                '告発に使うチップを消費
         End If
+    End Function
+    ''' <summary>
+    ''' The bot's judgment mode. Guess adds the cards GuessProc deduces to Exclude, unless they
+    ''' leave no combination (an opponent bluffed). On turn 1 the bot may bluff on the lowest
+    ''' witness that cannot be the culprit. Otherwise Aim picks the witness from the combinations
+    ''' left: Point by the expected score EndRound would give, Rank by how often it is the culprit,
+    ''' Top where the leading opponent has most chips. The highest unspent chip goes on a witness
+    ''' that is the culprit in at least half of the combinations, else the lowest. Ties go to the
+    ''' lower-numbered witness.
+    ''' </summary>
+    Private Function AI_Accuse(BotNo As Integer, Exclude As ExcludeInfo) As Accuse     '状況判断モードの告発
+        Dim CriminalCount(7) As Integer
+        Dim ComCase, MisCase As Integer
+        Dim ToTal_Case As Integer
+        Dim LowChip, HighChip As Integer
+        Dim Max As Double = -100
+        Dim Psbl As Double
+        Dim Chip As Integer
+        For Num As Integer = 3 To 1 Step -1                                 '未使用チップの最小と最大
+            If PlayerChip(BotNo + 1, Num) > 0 Then
+                LowChip = Num
+                If HighChip = 0 Then HighChip = Num
+            End If
+        Next
+        If UseGuess(BotNo) Then                                             'Guessで推定したカードを除外条件に追加
+            Dim Guessed As ExcludeInfo = GuessProc(BotNo, Exclude)
+            Dim WithGuess As ExcludeInfo = Exclude
+            ReDim Preserve WithGuess.ExcludeSituation(Exclude.Count + Guessed.Count)
+            For Num As Integer = 1 To Guessed.Count
+                WithGuess.Count += 1
+                WithGuess.ExcludeSituation(WithGuess.Count) = Guessed.ExcludeSituation(Num)
+            Next
+            ' With no combination left an opponent bluffed, and the guess is dropped.
+            If CountCases(WithGuess, New Integer(7) {}, ComCase, MisCase) > 0 Then Exclude = WithGuess
+        End If
+
+        UseBluff(BotNo) = Turn = 1 AndAlso Rnd() < (Bluff_Level(BotNo) - 1) / 4   'ブラフはラウンド最初の告発のみ
+        If UseBluff(BotNo) Then
+            For s As Integer = 1 To 7
+                If SituationNum(s) > 0 AndAlso Not MayCriminal(s, Exclude) Then    '犯人でありえない参考人を告発
+                    BluffWitness(BotNo) = s
+                    AI_Accuse.Witness = s
+                    AI_Accuse.Chip = LowChip
+                    Return AI_Accuse
+                End If
+            Next
+        End If
+
+        ToTal_Case = CountCases(Exclude, CriminalCount, ComCase, MisCase)
+        AimTarget(BotNo) = 0
+        If AIM_Level(BotNo) = 2 Then                                        'Rank:犯人となる組合せが最多の参考人
+            Max = -1
+            For s As Integer = 1 To 7
+                If SituationNum(s) > 0 AndAlso CriminalCount(s) > Max Then
+                    Max = CriminalCount(s)
+                    AimTarget(BotNo) = s
+                End If
+            Next
+        ElseIf AIM_Level(BotNo) = 3 Then                                    'Top:首位の相手のチップが最多の参考人
+            Dim Leader, Most As Integer
+            For Player As Integer = 1 To PlayerNum
+                If Player <> BotNo + 1 AndAlso (Leader = 0 OrElse GamePoint(Player) > GamePoint(Leader)) Then Leader = Player
+            Next
+            For s As Integer = 1 To 7
+                For Num As Integer = 1 To 6
+                    If ChipOnWitness(s, Num).Player = Leader AndAlso ChipOnWitness(s, Num).Count > Most Then
+                        Most = ChipOnWitness(s, Num).Count
+                        AimTarget(BotNo) = s
+                    End If
+                Next
+            Next
+            If CriminalCount(AimTarget(BotNo)) = 0 Then AimTarget(BotNo) = 0  '犯人の可能性が無ければPointと同じ
+        End If
+        If AimTarget(BotNo) = 0 Then                                        'Point:期待得点が最大の参考人
+            For s As Integer = 1 To 7
+                If SituationNum(s) > 0 Then
+                    Chip = If(CriminalCount(s) * 2 >= ToTal_Case, HighChip, LowChip)
+                    ' The expected score follows EndRound: the culprit pays the chip, plus 1 while
+                    ' nobody has a chip on s; complicity pays half of it and misidentify costs it.
+                    Psbl = CriminalCount(s) / ToTal_Case * (Chip + If(ChipOnWitness(s, 1).Player = 0, 1, 0))
+                    If s = 2 Then Psbl += ComCase / ToTal_Case * Int(Chip / 2)
+                    If s = 6 Then Psbl -= MisCase / ToTal_Case * Chip
+                    If Psbl > Max Then
+                        Max = Psbl
+                        AimTarget(BotNo) = s
+                    End If
+                End If
+            Next
+        End If
+        AI_Accuse.Witness = AimTarget(BotNo)
+        AI_Accuse.Chip = If(CriminalCount(AimTarget(BotNo)) * 2 >= ToTal_Case, HighChip, LowChip)
     End Function
     ''' <summary>
     ''' Collects cards known not to be the hidden card of their witness. These are the open cards,
@@ -833,23 +942,11 @@ Partial Module Module1
     ''' combination must survive Exclude for the scores to be usable.
     ''' </summary>
     Private Function Guess_Accuse(Player As Integer, Exclude As ExcludeInfo) As Accuse　        'Guess告発　戻り値の遮断点を返すために戻り値はAccuse()  
-        Dim CaseIdx(7) As Integer
         Dim CriminalCount(7) As Integer
-        Dim Case_Ok As Boolean
-        Dim bCom, bMis As Boolean  'RtnVarにセットは使い難い
         Dim J As Integer
-        Dim J1, J2 As Integer
-        Dim RtnCriminal As Integer
-
-        For J1 = 1 To 7
-            CriminalCount(J1) = 0
-            If SituationNum(J1) > 0 Then
-                CaseIdx(J1) = 1
-            End If
-        Next
-        Dim ToTal_Case As Integer = 0
-        Dim ComCase As Integer = 0
-        Dim MisCase As Integer = 0
+        Dim J2 As Integer
+        Dim ComCase, MisCase As Integer
+        Dim ToTal_Case As Integer = CountCases(Exclude, CriminalCount, ComCase, MisCase)
         Dim Psbl(7) As Double
         Dim Mike As Double
         Dim P_Com As Double
@@ -858,43 +955,6 @@ Partial Module Module1
         Dim RtnVar As Accuse
         Dim MChipCnt As Double
 
-        ToTal_Case = 0
-        ' This is the same odometer as MayCriminal, but every consistent combination is counted.
-        ' With 6 players the witnesses hold 3, 4, 4, 5, 5, 5 and 6 identities, giving 36 000
-        ' combinations per call, and GuessProc calls this once per hypothetical hand.
-        Do
-            Case_Ok = True
-            For J1 = 1 To 7
-                If SituationNum(J1) > 0 Then
-                    For J2 = 1 To Exclude.Count
-                        If Exclude.ExcludeSituation(J2).Witness = J1 And Exclude.ExcludeSituation(J2).Identity = CaseIdx(J1) Then
-                            Case_Ok = False
-                            Exit For
-                        End If
-                    Next
-                End If
-                If Not Case_Ok Then Exit For
-            Next
-            If Case_Ok Then
-                RtnCriminal = JudgeCriminal(CaseIdx, bCom, bMis)
-                CriminalCount(RtnCriminal) += 1
-                If bCom Then ComCase += 1
-                If bMis Then MisCase += 1
-                ToTal_Case += 1
-            End If
-
-            For J1 = 1 To 7
-                If SituationNum(J1) > 0 Then
-                    If CaseIdx(J1) < SituationNum(J1) Then
-                        CaseIdx(J1) += 1
-                        Exit For
-                    Else
-                        CaseIdx(J1) = 1
-                    End If
-                End If
-            Next
-
-        Loop Until J1 > 7 And CaseIdx(7) = 1
         ' Every Psbl stays far above −100; the lowest reachable is about 0 − 2 − 2 − 0.06.
         Val = -100
         For s As Integer = 1 To 7
@@ -944,6 +1004,63 @@ Partial Module Module1
         Next
         Return RtnVar
     End Function　　　　　　　　　　　　　　
+    ''' <summary>
+    ''' Counts the combinations of hidden cards consistent with Exclude: how often each witness is
+    ''' the culprit (CriminalCount), and how often complicity and misidentify hold. Returns the
+    ''' number of combinations.
+    ''' </summary>
+    Private Function CountCases(Exclude As ExcludeInfo, CriminalCount() As Integer, ByRef ComCase As Integer, ByRef MisCase As Integer) As Integer
+        Dim CaseIdx(7) As Integer
+        Dim Case_Ok As Boolean
+        Dim bCom, bMis As Boolean  'RtnVarにセットは使い難い
+        Dim J1, J2 As Integer
+        Dim RtnCriminal As Integer
+        Dim ToTal_Case As Integer = 0
+        ComCase = 0
+        MisCase = 0
+        For J1 = 1 To 7
+            If SituationNum(J1) > 0 Then
+                CaseIdx(J1) = 1
+            End If
+        Next
+        ' This is the same odometer as MayCriminal, but every consistent combination is counted.
+        ' With 6 players the witnesses hold 3, 4, 4, 5, 5, 5 and 6 identities, giving 36 000
+        ' combinations per call, and GuessProc calls Guess_Accuse once per hypothetical hand.
+        Do
+            Case_Ok = True
+            For J1 = 1 To 7
+                If SituationNum(J1) > 0 Then
+                    For J2 = 1 To Exclude.Count
+                        If Exclude.ExcludeSituation(J2).Witness = J1 And Exclude.ExcludeSituation(J2).Identity = CaseIdx(J1) Then
+                            Case_Ok = False
+                            Exit For
+                        End If
+                    Next
+                End If
+                If Not Case_Ok Then Exit For
+            Next
+            If Case_Ok Then
+                RtnCriminal = JudgeCriminal(CaseIdx, bCom, bMis)
+                CriminalCount(RtnCriminal) += 1
+                If bCom Then ComCase += 1
+                If bMis Then MisCase += 1
+                ToTal_Case += 1
+            End If
+
+            For J1 = 1 To 7
+                If SituationNum(J1) > 0 Then
+                    If CaseIdx(J1) < SituationNum(J1) Then
+                        CaseIdx(J1) += 1
+                        Exit For
+                    Else
+                        CaseIdx(J1) = 1
+                    End If
+                End If
+            Next
+
+        Loop Until J1 > 7 And CaseIdx(7) = 1
+        Return ToTal_Case
+    End Function
     Private Sub Guess_Check(Player As Integer, Situation() As SituationInfo, Handlist As List(Of GuessHand))
         Dim Idx As Integer
         Dim Witness As Integer

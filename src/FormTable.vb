@@ -1,0 +1,3 @@
+Public Class FormTable
+
+End Class
