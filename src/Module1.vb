@@ -249,6 +249,56 @@ Partial Module Module1
             Next
         Next
     End Sub
+    ''' <summary>
+    ''' Deals a round: each witness in play gets a hidden card, the other cards are shuffled and
+    ''' dealt 4 to each player, and the one card left lies face down until EndRound. Chips, chip
+    ''' boxes, open rows and the last accusations start empty.
+    ''' </summary>
+    Public Sub DealCards()                                              'ラウンド開始時の配札
+        Dim Deck As New List(Of SituationInfo)
+        Dim Card As SituationInfo
+        For s As Integer = 1 To 7
+            If SituationNum(s) > 0 Then
+                HideSituation(s) = Int(Rnd() * SituationNum(s)) + 1             '真の状況証拠カード
+                HideSituationCard(s).Image = Nothing                            '裏面に戻す
+                For i As Integer = 1 To SituationNum(s)
+                    Card.Witness = s
+                    Card.Identity = i
+                    ' Inserting each card at a random place shuffles the deck.
+                    If i <> HideSituation(s) Then Deck.Insert(Int(Rnd() * (Deck.Count + 1)), Card)
+                Next
+            End If
+            OpenSituationNum(s) = 0
+            For i As Integer = 1 To 6
+                ChipOnWitness(s, i) = New ChipInfo With {.Point = New Integer(3) {}}
+                AccuseChip(s, i).Image = New Drawing.Bitmap(350, 100)           '3枚まで50～100px間隔で描画
+                AccuseChip(s, i).Visible = False
+                If i < 6 AndAlso OpenSituationCard(s, i) IsNot Nothing Then OpenSituationCard(s, i).Visible = False
+            Next
+        Next
+        For Player As Integer = 1 To PlayerNum
+            PlayerHand(Player, 0) = New SituationInfo
+            For i As Integer = 1 To 4
+                PlayerHand(Player, i) = Deck(Player * 4 + i - 5)
+            Next
+            SortHand(Player)
+            HandIndex(Player) = New List(Of Integer) From {1, 2, 3, 4}
+            For c As Integer = 1 To 3
+                PlayerChip(Player, c) = c                                       'チップは全て未使用
+            Next
+        Next
+        LastHideSituation = Deck(PlayerNum * 4)                                 '残りの1枚は伏せたまま
+        LastHideSituationCard.Image = HideSituationCard(LastHideSituation.Witness).BackgroundImage
+        Array.Clear(LastAccuse, 0, LastAccuse.Length)
+        Array.Clear(LastChip, 0, LastChip.Length)
+        For c As Integer = 1 To 3
+            HandChip(c).Visible = True
+        Next
+        Turn = 1
+        HandVisible()
+        PanelVisible()
+        StartPhase1()
+    End Sub
     Public Sub HandVisible()                    '対戦時の自分の手札を表示
         For i As Integer = 1 To 4
             HandSituationCard(i).Image = Situation(PlayerHand(1, i).Witness, PlayerHand(1, i).Identity).Image
@@ -424,6 +474,16 @@ Partial Module Module1
         HandChip(SelectAccuse.Chip).BorderStyle = BorderStyle.None
         HandChip(SelectAccuse.Chip).Visible = False
         PlayPhase2(1)
+        For i = 1 To 7
+            WitnessCard(i).Enabled = False                                 '告発後は選択不可に
+            If i <= 3 Then HandChip(i).Enabled = False
+        Next
+        NextSeat()
+    End Sub
+    ''' <summary>
+    ''' Moves on after a seat has accused, the human's in subAccuse or a bot's in FormTable's timer.
+    ''' </summary>
+    Public Sub NextSeat()
         If PlayIndex < PlayerNum Then
             PlayIndex += 1
             FormPlay.Timer1.Enabled = True

@@ -14,6 +14,7 @@ Module Program
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
         Application.Run(New FormSplash)
+        Randomize()                                                     '毎回違う配札に
         PlayerNum = My.Settings.PlayerNum
         AI_Level(1) = My.Settings.AI_Level1
         AI_Level(2) = My.Settings.AI_Level2
