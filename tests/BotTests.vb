@@ -30,16 +30,20 @@ Public Class BotTests
         Assert.Equal(0, PlayerChip(2, 3))
     End Sub
 
-    <Fact>
-    Public Sub UsuallyBluffsOnTurnOneWithTheLowestChip()
+    ''' <summary>With Bluff Usually, turn 1 accuses Mr.Orange, who cannot be the culprit.</summary>
+    <Theory>
+    <InlineData(1, 3, 1)>
+    <InlineData(2, 1, 3)>
+    Public Sub UsuallyBluffsOnTurnOneWithTheLowestChip(Turn As Integer, Witness As Integer, Chip As Integer)
         BotOne(2, 5, False)
         Leave(1, 3)
         Leave(3, 1)
         Leave(5, 1)
         Leave(7, 1)
+        Module1.Turn = Turn
         Dim Choice As Accuse = BotOneAccuses()
-        Assert.Equal({3, 1}, {Choice.Witness, Choice.Chip})           'Mr.Orangeは犯人になりえない
-        Assert.Equal(0, PlayerChip(2, 1))
+        Assert.Equal({Witness, Chip}, {Choice.Witness, Choice.Chip})
+        Assert.Equal(0, PlayerChip(2, Chip))
     End Sub
 
     ''' <summary>

@@ -65,15 +65,17 @@ Public Class TableTests
         DealCards()
         Click("pctHand_Click", FormPlay.pctHand1)
         Dim Witness As Integer = Part("PlayerHand", "Witness", 1, 0)
-        PlayIndex = Array.IndexOf(PlaySeq, 1, 1)
-        Click("Timer1_Tick", FormPlay.Timer1)                       'あなたの席
+        PlaySeq(Array.IndexOf(PlaySeq, 1, 1)) = PlaySeq(1)          'あなたが最初の席、後にBotが続く
+        PlaySeq(1) = 1
+        PlayIndex = 1
+        Click("Timer1_Tick", FormPlay.Timer1)
         Click("pctWitness_Click", FormPlay.pctWitness5)
         Click("pctHandChip_Click", FormPlay.pctHandChip3)
         Assert.Equal(1, Part("ChipOnWitness", "Player", 5, 1))
         Assert.Equal(3, DirectCast(Part("ChipOnWitness", "Point", 5, 1), Integer())(1))
         Assert.Equal(1, DirectCast(Field("OpenSituationNum"), Integer())(Witness))
         Assert.Equal(Part("PlayerHand", "Identity", 1, 0), DirectCast(Field("OpenSituation"), Integer(,))(Witness, 1))
-        ' A second accusation in the same turn is not possible.
+        ' While the bots' seats follow, a second accusation is not possible.
         Assert.False(FormPlay.pctHandChip1.Enabled)
         Assert.False(FormPlay.pctWitness1.Enabled)
     End Sub
@@ -85,14 +87,15 @@ Public Class TableTests
         For Turn As Integer = 1 To 3
             Click("pctHand_Click", FormPlay.Controls.Find("pctHand" & Turn, True)(0))
             Click("btnNext_Click", FormPlay.btnNext)
-            Do While Module1.Turn = Turn
+            For Seat As Integer = 1 To 3                                'タイマー1回で1席
                 Dim Human As Boolean = PlaySeq(PlayIndex) = 1
                 Click("Timer1_Tick", FormPlay.Timer1)
                 If Human Then
                     Click("pctHandChip_Click", FormPlay.Controls.Find("pctHandChip" & Turn, True)(0))
                     Click("pctWitness_Click", FormPlay.pctWitness1)
                 End If
-            Loop
+            Next
+            Assert.Equal(Turn + 1, Module1.Turn)
         Next
         Dim Chips As Integer = 0
         For Witness As Integer = 1 To 7
