@@ -658,11 +658,13 @@ Partial Module Module1
                 WithGuess.Count += 1
                 WithGuess.ExcludeSituation(WithGuess.Count) = Guessed.ExcludeSituation(Num)
             Next
+            ToTal_Case = CountCases(WithGuess, CriminalCount, ComCase, MisCase)
             ' With no combination left an opponent bluffed, and the guess is dropped.
-            If CountCases(WithGuess, New Integer(7) {}, ComCase, MisCase) > 0 Then Exclude = WithGuess
+            If ToTal_Case > 0 Then Exclude = WithGuess
         End If
+        If ToTal_Case = 0 Then ToTal_Case = CountCases(Exclude, CriminalCount, ComCase, MisCase)
 
-        UseBluff(BotNo) = Turn = 1 AndAlso Rnd() < (Bluff_Level(BotNo) - 1) / 4   'ブラフはラウンド最初の告発のみ
+        UseBluff(BotNo) = (Turn = 1 AndAlso Rnd() < (Bluff_Level(BotNo) - 1) / 4)   'ブラフはラウンド最初の告発のみ
         If UseBluff(BotNo) Then
             For s As Integer = 1 To 7
                 If SituationNum(s) > 0 AndAlso Not MayCriminal(s, Exclude) Then    '犯人でありえない参考人を告発
@@ -674,7 +676,6 @@ Partial Module Module1
             Next
         End If
 
-        ToTal_Case = CountCases(Exclude, CriminalCount, ComCase, MisCase)
         AimTarget(BotNo) = 0
         If AIM_Level(BotNo) = 2 Then                                        'Rank:犯人となる組合せが最多の参考人
             Max = -1
