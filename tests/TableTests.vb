@@ -55,8 +55,8 @@ Public Class TableTests
         Assert.Equal(99, Part("PlayerHand", "Witness", 1, 2))
         For Seat As Integer = 1 To 2
             Assert.True(Revealed(PlaySeq(Seat)) < Revealed(PlaySeq(Seat + 1)))
-            Assert.Equal(3, HandIndex(Seat).Count)
         Next
+        Assert.All({2, 3}, Sub(Bot) Assert.Equal(3, HandIndex(Bot).Count))
     End Sub
 
     <Fact>
