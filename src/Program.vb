@@ -12,7 +12,7 @@ Module Program
     <STAThread()>
     Sub Main()
         Application.EnableVisualStyles()
-        Application.SetCompatibleTextRenderingDefault(False)
+        Application.SetCompatibleTextRenderingDefault(True)
         Application.Run(New FormSplash)
         Randomize()                                                     '毎回違う配札に
         PlayerNum = My.Settings.PlayerNum
