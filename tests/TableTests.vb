@@ -165,4 +165,44 @@ Public Class TableTests
         Assert.Equal({"2nd Place", "Winner", "Bottom"}, Ranks)
         Standings.Close()
     End Sub
+
+    <Fact>
+    Public Sub FormPointShowsTheRoundScoresOfEachPlayer()
+        NewTable(5)
+        DealCards()
+        Array.Copy({0, 3, 0, 1, 1, 1, 4, 1}, DirectCast(Field("HideSituation"), Integer()), 8)  'Mr.Redが犯人、誤認あり
+        PutChips(1, 1, 2, 3)
+        PutChips(1, 2, 3, 1, 2)
+        PutChips(6, 1, 5, 2)
+        EndRound()
+        Dim Results As New FormPoint
+        Results.Show()
+        GetType(FormPoint).GetMethod("FormPoint_Activated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Results, {Results, EventArgs.Empty})
+        Dim Row = Function(Name As String, Player As Integer) Results.Controls.Find(Name & Player, True)(0)
+        Dim Rows = From Player In {1, 2, 3, 4, 5} Select Row("lblPlayer", Player).Text & "|" & Row("lblScore", Player).Text & "|" & Row("lblRT", Player).Text & "|" & Row("lblGT", Player).Text
+        Assert.Equal({"あなた||0|0",
+                      PanelPlayerName(2).Text & "|告発ポイント(3),第一告発ボーナス(1)|4|4",
+                      PanelPlayerName(3).Text & "|告発ポイント(3)|3|3",
+                      PanelPlayerName(4).Text & "||0|0",
+                      PanelPlayerName(5).Text & "|潜入捜査(-2)|-2|-2"}, Rows)
+        Assert.True(Row("lblPlayer", 5).Visible)
+        Assert.False(Row("lblPlayer", 6).Visible Or Row("lblScore", 6).Visible Or Row("lblRT", 6).Visible Or Row("lblGT", 6).Visible)
+        Results.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FormSetUpStartTakesThePlayerCountAndTheBotsSettings()
+        PlayerNum = 3
+        Dim SetUp As New FormSetUp
+        SetUp.Show()
+        Application.DoEvents()
+        SetUp.CmbPlayerNum.SelectedIndex = 2
+        SetUp.CmbAI4.SelectedIndex = 4
+        SetUp.CmbBluff4.SelectedIndex = 3
+        SetUp.ChkGuess4.Checked = True
+        SetUp.BtnStart.PerformClick()
+        Assert.Equal({5, 5, 4}, {PlayerNum, AI_Level(4), Bluff_Level(4)})
+        Assert.True(UseGuess(4))
+        Assert.True(SetUp.IsDisposed)
+    End Sub
 End Class
