@@ -33,7 +33,12 @@ Module TableHelper
 
     ''' <summary>Raises one of the table's event handlers as a click on Sender would.</summary>
     Sub Click(Handler As String, Sender As Object)
-        GetType(FormTable).GetMethod(Handler, Flags).Invoke(FormPlay, {Sender, EventArgs.Empty})
+        Raise(FormPlay, Handler, Sender)
+    End Sub
+
+    ''' <summary>Runs Handler, an event handler of Target, as if Sender had raised its event.</summary>
+    Sub Raise(Target As Object, Handler As String, Sender As Object)
+        Target.GetType().GetMethod(Handler, Flags).Invoke(Target, {Sender, EventArgs.Empty})
     End Sub
 
     ''' <summary>Reads a field of a structure held in one of Module1's arrays.</summary>

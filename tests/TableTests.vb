@@ -160,7 +160,7 @@ Public Class TableTests
         GamePoint(3) = 2
         Dim Standings As New FormEnd
         Standings.Show()
-        GetType(FormEnd).GetMethod("FormEnd_Shown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Standings, {Standings, EventArgs.Empty})
+        Raise(Standings, "FormEnd_Shown", Standings)
         Dim Ranks = From Player In {1, 2, 3} Select Standings.Controls.Find("lblRank" & Player, True)(0).Text
         Assert.Equal({"2nd Place", "Winner", "Bottom"}, Ranks)
         Standings.Close()
@@ -177,7 +177,7 @@ Public Class TableTests
         EndRound()
         Dim Results As New FormPoint
         Results.Show()
-        GetType(FormPoint).GetMethod("FormPoint_Activated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Results, {Results, EventArgs.Empty})
+        Raise(Results, "FormPoint_Activated", Results)
         Dim Row = Function(Name As String, Player As Integer) Results.Controls.Find(Name & Player, True)(0)
         Dim Rows = From Player In {1, 2, 3, 4, 5} Select Row("lblPlayer", Player).Text & "|" & Row("lblScore", Player).Text & "|" & Row("lblRT", Player).Text & "|" & Row("lblGT", Player).Text
         Assert.Equal({"あなた||0|0",
