@@ -65,7 +65,7 @@ Public Class FormEnd
                 For j = 1 To PlayerNum
                     If GamePoint(i) < GamePoint(j) Then
                         rank_place(i) += 1
-                    ElseIf GamePoint(i) = GamePoint(j) And rank_place(i) = 0 Then
+                    ElseIf GamePoint(i) = GamePoint(j) Then
                         ' Equal game totals are compared on the round 3 sum, then on that round's
                         ' first-accusation bonus.
                         If (Point(i, 3).Criminal + Point(i, 3).CriminalFirst + Point(i, 3).Complicity + Point(i, 3).Misidentify) < (Point(j, 3).Criminal + Point(j, 3).CriminalFirst + Point(j, 3).Complicity + Point(j, 3).Misidentify) Then

@@ -1031,13 +1031,13 @@ Partial Module Module1
                 Else
                     P_Mis = 0
                 End If
+                MChipCnt = 0
                 ' J is 1 only when nobody held the first slot of s at the player's last
                 ' accusation, so the first-placer bonus was still open.
                 If LastChip(Player, s) = 0 Then
                     J = 1
                 Else
                     J = 0
-                    MChipCnt = 0
                     ' A witness the player already holds but did not accuse last time loses 0.01
                     ' per chip there, e.g. 2 chips cost 0.02. This only separates near ties.
                     If LastAccuse(Player).Witness <> s Then
