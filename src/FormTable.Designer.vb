@@ -131,7 +131,7 @@ Partial Class FormTable
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
         Me.pnlPlayer1 = New System.Windows.Forms.Panel()
         Me.lblPlayer1 = New System.Windows.Forms.Label()
-        Me.lblPont1 = New System.Windows.Forms.Label()
+        Me.lblPoint1 = New System.Windows.Forms.Label()
         Me.pctPlayerMark1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation1_1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation1_2 = New System.Windows.Forms.PictureBox()
@@ -140,7 +140,7 @@ Partial Class FormTable
         Me.pctPlaySituation1 = New System.Windows.Forms.PictureBox()
         Me.pnlPlayer2 = New System.Windows.Forms.Panel()
         Me.lblPlayer2 = New System.Windows.Forms.Label()
-        Me.lblPont2 = New System.Windows.Forms.Label()
+        Me.lblPoint2 = New System.Windows.Forms.Label()
         Me.pctPlayerMark2 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation2_1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation2_2 = New System.Windows.Forms.PictureBox()
@@ -149,7 +149,7 @@ Partial Class FormTable
         Me.pctPlaySituation2 = New System.Windows.Forms.PictureBox()
         Me.pnlPlayer3 = New System.Windows.Forms.Panel()
         Me.lblPlayer3 = New System.Windows.Forms.Label()
-        Me.lblPont3 = New System.Windows.Forms.Label()
+        Me.lblPoint3 = New System.Windows.Forms.Label()
         Me.pctPlayerMark3 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation3_1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation3_2 = New System.Windows.Forms.PictureBox()
@@ -158,7 +158,7 @@ Partial Class FormTable
         Me.pctPlaySituation3 = New System.Windows.Forms.PictureBox()
         Me.pnlPlayer4 = New System.Windows.Forms.Panel()
         Me.lblPlayer4 = New System.Windows.Forms.Label()
-        Me.lblPont4 = New System.Windows.Forms.Label()
+        Me.lblPoint4 = New System.Windows.Forms.Label()
         Me.pctPlayerMark4 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation4_1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation4_2 = New System.Windows.Forms.PictureBox()
@@ -167,7 +167,7 @@ Partial Class FormTable
         Me.pctPlaySituation4 = New System.Windows.Forms.PictureBox()
         Me.pnlPlayer5 = New System.Windows.Forms.Panel()
         Me.lblPlayer5 = New System.Windows.Forms.Label()
-        Me.lblPont5 = New System.Windows.Forms.Label()
+        Me.lblPoint5 = New System.Windows.Forms.Label()
         Me.pctPlayerMark5 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation5_1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation5_2 = New System.Windows.Forms.PictureBox()
@@ -176,7 +176,7 @@ Partial Class FormTable
         Me.pctPlaySituation5 = New System.Windows.Forms.PictureBox()
         Me.pnlPlayer6 = New System.Windows.Forms.Panel()
         Me.lblPlayer6 = New System.Windows.Forms.Label()
-        Me.lblPont6 = New System.Windows.Forms.Label()
+        Me.lblPoint6 = New System.Windows.Forms.Label()
         Me.pctPlayerMark6 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation6_1 = New System.Windows.Forms.PictureBox()
         Me.pctPanelSituation6_2 = New System.Windows.Forms.PictureBox()
@@ -1417,7 +1417,7 @@ Partial Class FormTable
         Me.pnlPlayer1.Controls.Add(Me.pctPanelSituation1_2)
         Me.pnlPlayer1.Controls.Add(Me.pctPanelSituation1_1)
         Me.pnlPlayer1.Controls.Add(Me.pctPlayerMark1)
-        Me.pnlPlayer1.Controls.Add(Me.lblPont1)
+        Me.pnlPlayer1.Controls.Add(Me.lblPoint1)
         Me.pnlPlayer1.Controls.Add(Me.lblPlayer1)
         Me.pnlPlayer1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlPlayer1.Location = New System.Drawing.Point(3, 3)
@@ -1434,14 +1434,14 @@ Partial Class FormTable
         Me.lblPlayer1.TabIndex = 107
         Me.lblPlayer1.Text = "あなた"
         '
-        'lblPont1
+        'lblPoint1
         '
-        Me.lblPont1.AutoSize = True
-        Me.lblPont1.Location = New System.Drawing.Point(3, 20)
-        Me.lblPont1.Name = "lblPont1"
-        Me.lblPont1.Size = New System.Drawing.Size(53, 12)
-        Me.lblPont1.TabIndex = 108
-        Me.lblPont1.Text = "Score:00"
+        Me.lblPoint1.AutoSize = True
+        Me.lblPoint1.Location = New System.Drawing.Point(3, 20)
+        Me.lblPoint1.Name = "lblPoint1"
+        Me.lblPoint1.Size = New System.Drawing.Size(53, 12)
+        Me.lblPoint1.TabIndex = 108
+        Me.lblPoint1.Text = "Score:00"
         '
         'pctPlayerMark1
         '
@@ -1501,7 +1501,7 @@ Partial Class FormTable
         Me.pnlPlayer2.Controls.Add(Me.pctPanelSituation2_2)
         Me.pnlPlayer2.Controls.Add(Me.pctPanelSituation2_1)
         Me.pnlPlayer2.Controls.Add(Me.pctPlayerMark2)
-        Me.pnlPlayer2.Controls.Add(Me.lblPont2)
+        Me.pnlPlayer2.Controls.Add(Me.lblPoint2)
         Me.pnlPlayer2.Controls.Add(Me.lblPlayer2)
         Me.pnlPlayer2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlPlayer2.Location = New System.Drawing.Point(185, 3)
@@ -1518,14 +1518,14 @@ Partial Class FormTable
         Me.lblPlayer2.TabIndex = 116
         Me.lblPlayer2.Text = "Bot1"
         '
-        'lblPont2
+        'lblPoint2
         '
-        Me.lblPont2.AutoSize = True
-        Me.lblPont2.Location = New System.Drawing.Point(3, 20)
-        Me.lblPont2.Name = "lblPont2"
-        Me.lblPont2.Size = New System.Drawing.Size(53, 12)
-        Me.lblPont2.TabIndex = 117
-        Me.lblPont2.Text = "Score:00"
+        Me.lblPoint2.AutoSize = True
+        Me.lblPoint2.Location = New System.Drawing.Point(3, 20)
+        Me.lblPoint2.Name = "lblPoint2"
+        Me.lblPoint2.Size = New System.Drawing.Size(53, 12)
+        Me.lblPoint2.TabIndex = 117
+        Me.lblPoint2.Text = "Score:00"
         '
         'pctPlayerMark2
         '
@@ -1585,7 +1585,7 @@ Partial Class FormTable
         Me.pnlPlayer3.Controls.Add(Me.pctPanelSituation3_2)
         Me.pnlPlayer3.Controls.Add(Me.pctPanelSituation3_1)
         Me.pnlPlayer3.Controls.Add(Me.pctPlayerMark3)
-        Me.pnlPlayer3.Controls.Add(Me.lblPont3)
+        Me.pnlPlayer3.Controls.Add(Me.lblPoint3)
         Me.pnlPlayer3.Controls.Add(Me.lblPlayer3)
         Me.pnlPlayer3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlPlayer3.Location = New System.Drawing.Point(367, 3)
@@ -1602,14 +1602,14 @@ Partial Class FormTable
         Me.lblPlayer3.TabIndex = 125
         Me.lblPlayer3.Text = "Bot2"
         '
-        'lblPont3
+        'lblPoint3
         '
-        Me.lblPont3.AutoSize = True
-        Me.lblPont3.Location = New System.Drawing.Point(3, 20)
-        Me.lblPont3.Name = "lblPont3"
-        Me.lblPont3.Size = New System.Drawing.Size(53, 12)
-        Me.lblPont3.TabIndex = 126
-        Me.lblPont3.Text = "Score:00"
+        Me.lblPoint3.AutoSize = True
+        Me.lblPoint3.Location = New System.Drawing.Point(3, 20)
+        Me.lblPoint3.Name = "lblPoint3"
+        Me.lblPoint3.Size = New System.Drawing.Size(53, 12)
+        Me.lblPoint3.TabIndex = 126
+        Me.lblPoint3.Text = "Score:00"
         '
         'pctPlayerMark3
         '
@@ -1669,7 +1669,7 @@ Partial Class FormTable
         Me.pnlPlayer4.Controls.Add(Me.pctPanelSituation4_2)
         Me.pnlPlayer4.Controls.Add(Me.pctPanelSituation4_1)
         Me.pnlPlayer4.Controls.Add(Me.pctPlayerMark4)
-        Me.pnlPlayer4.Controls.Add(Me.lblPont4)
+        Me.pnlPlayer4.Controls.Add(Me.lblPoint4)
         Me.pnlPlayer4.Controls.Add(Me.lblPlayer4)
         Me.pnlPlayer4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlPlayer4.Location = New System.Drawing.Point(549, 3)
@@ -1686,14 +1686,14 @@ Partial Class FormTable
         Me.lblPlayer4.TabIndex = 134
         Me.lblPlayer4.Text = "Bot3"
         '
-        'lblPont4
+        'lblPoint4
         '
-        Me.lblPont4.AutoSize = True
-        Me.lblPont4.Location = New System.Drawing.Point(3, 20)
-        Me.lblPont4.Name = "lblPont4"
-        Me.lblPont4.Size = New System.Drawing.Size(53, 12)
-        Me.lblPont4.TabIndex = 135
-        Me.lblPont4.Text = "Score:00"
+        Me.lblPoint4.AutoSize = True
+        Me.lblPoint4.Location = New System.Drawing.Point(3, 20)
+        Me.lblPoint4.Name = "lblPoint4"
+        Me.lblPoint4.Size = New System.Drawing.Size(53, 12)
+        Me.lblPoint4.TabIndex = 135
+        Me.lblPoint4.Text = "Score:00"
         '
         'pctPlayerMark4
         '
@@ -1753,7 +1753,7 @@ Partial Class FormTable
         Me.pnlPlayer5.Controls.Add(Me.pctPanelSituation5_2)
         Me.pnlPlayer5.Controls.Add(Me.pctPanelSituation5_1)
         Me.pnlPlayer5.Controls.Add(Me.pctPlayerMark5)
-        Me.pnlPlayer5.Controls.Add(Me.lblPont5)
+        Me.pnlPlayer5.Controls.Add(Me.lblPoint5)
         Me.pnlPlayer5.Controls.Add(Me.lblPlayer5)
         Me.pnlPlayer5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlPlayer5.Location = New System.Drawing.Point(731, 3)
@@ -1770,14 +1770,14 @@ Partial Class FormTable
         Me.lblPlayer5.TabIndex = 143
         Me.lblPlayer5.Text = "Bot4"
         '
-        'lblPont5
+        'lblPoint5
         '
-        Me.lblPont5.AutoSize = True
-        Me.lblPont5.Location = New System.Drawing.Point(3, 20)
-        Me.lblPont5.Name = "lblPont5"
-        Me.lblPont5.Size = New System.Drawing.Size(53, 12)
-        Me.lblPont5.TabIndex = 144
-        Me.lblPont5.Text = "Score:00"
+        Me.lblPoint5.AutoSize = True
+        Me.lblPoint5.Location = New System.Drawing.Point(3, 20)
+        Me.lblPoint5.Name = "lblPoint5"
+        Me.lblPoint5.Size = New System.Drawing.Size(53, 12)
+        Me.lblPoint5.TabIndex = 144
+        Me.lblPoint5.Text = "Score:00"
         '
         'pctPlayerMark5
         '
@@ -1837,7 +1837,7 @@ Partial Class FormTable
         Me.pnlPlayer6.Controls.Add(Me.pctPanelSituation6_2)
         Me.pnlPlayer6.Controls.Add(Me.pctPanelSituation6_1)
         Me.pnlPlayer6.Controls.Add(Me.pctPlayerMark6)
-        Me.pnlPlayer6.Controls.Add(Me.lblPont6)
+        Me.pnlPlayer6.Controls.Add(Me.lblPoint6)
         Me.pnlPlayer6.Controls.Add(Me.lblPlayer6)
         Me.pnlPlayer6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pnlPlayer6.Location = New System.Drawing.Point(913, 3)
@@ -1854,14 +1854,14 @@ Partial Class FormTable
         Me.lblPlayer6.TabIndex = 152
         Me.lblPlayer6.Text = "Bot5"
         '
-        'lblPont6
+        'lblPoint6
         '
-        Me.lblPont6.AutoSize = True
-        Me.lblPont6.Location = New System.Drawing.Point(3, 20)
-        Me.lblPont6.Name = "lblPont6"
-        Me.lblPont6.Size = New System.Drawing.Size(53, 12)
-        Me.lblPont6.TabIndex = 153
-        Me.lblPont6.Text = "Score:00"
+        Me.lblPoint6.AutoSize = True
+        Me.lblPoint6.Location = New System.Drawing.Point(3, 20)
+        Me.lblPoint6.Name = "lblPoint6"
+        Me.lblPoint6.Size = New System.Drawing.Size(53, 12)
+        Me.lblPoint6.TabIndex = 153
+        Me.lblPoint6.Text = "Score:00"
         '
         'pctPlayerMark6
         '
@@ -2323,7 +2323,7 @@ Partial Class FormTable
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents pnlPlayer1 As System.Windows.Forms.Panel
     Friend WithEvents lblPlayer1 As System.Windows.Forms.Label
-    Friend WithEvents lblPont1 As System.Windows.Forms.Label
+    Friend WithEvents lblPoint1 As System.Windows.Forms.Label
     Friend WithEvents pctPlayerMark1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation1_1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation1_2 As System.Windows.Forms.PictureBox
@@ -2332,7 +2332,7 @@ Partial Class FormTable
     Friend WithEvents pctPlaySituation1 As System.Windows.Forms.PictureBox
     Friend WithEvents pnlPlayer2 As System.Windows.Forms.Panel
     Friend WithEvents lblPlayer2 As System.Windows.Forms.Label
-    Friend WithEvents lblPont2 As System.Windows.Forms.Label
+    Friend WithEvents lblPoint2 As System.Windows.Forms.Label
     Friend WithEvents pctPlayerMark2 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation2_1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation2_2 As System.Windows.Forms.PictureBox
@@ -2341,7 +2341,7 @@ Partial Class FormTable
     Friend WithEvents pctPlaySituation2 As System.Windows.Forms.PictureBox
     Friend WithEvents pnlPlayer3 As System.Windows.Forms.Panel
     Friend WithEvents lblPlayer3 As System.Windows.Forms.Label
-    Friend WithEvents lblPont3 As System.Windows.Forms.Label
+    Friend WithEvents lblPoint3 As System.Windows.Forms.Label
     Friend WithEvents pctPlayerMark3 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation3_1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation3_2 As System.Windows.Forms.PictureBox
@@ -2350,7 +2350,7 @@ Partial Class FormTable
     Friend WithEvents pctPlaySituation3 As System.Windows.Forms.PictureBox
     Friend WithEvents pnlPlayer4 As System.Windows.Forms.Panel
     Friend WithEvents lblPlayer4 As System.Windows.Forms.Label
-    Friend WithEvents lblPont4 As System.Windows.Forms.Label
+    Friend WithEvents lblPoint4 As System.Windows.Forms.Label
     Friend WithEvents pctPlayerMark4 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation4_1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation4_2 As System.Windows.Forms.PictureBox
@@ -2359,7 +2359,7 @@ Partial Class FormTable
     Friend WithEvents pctPlaySituation4 As System.Windows.Forms.PictureBox
     Friend WithEvents pnlPlayer5 As System.Windows.Forms.Panel
     Friend WithEvents lblPlayer5 As System.Windows.Forms.Label
-    Friend WithEvents lblPont5 As System.Windows.Forms.Label
+    Friend WithEvents lblPoint5 As System.Windows.Forms.Label
     Friend WithEvents pctPlayerMark5 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation5_1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation5_2 As System.Windows.Forms.PictureBox
@@ -2368,7 +2368,7 @@ Partial Class FormTable
     Friend WithEvents pctPlaySituation5 As System.Windows.Forms.PictureBox
     Friend WithEvents pnlPlayer6 As System.Windows.Forms.Panel
     Friend WithEvents lblPlayer6 As System.Windows.Forms.Label
-    Friend WithEvents lblPont6 As System.Windows.Forms.Label
+    Friend WithEvents lblPoint6 As System.Windows.Forms.Label
     Friend WithEvents pctPlayerMark6 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation6_1 As System.Windows.Forms.PictureBox
     Friend WithEvents pctPanelSituation6_2 As System.Windows.Forms.PictureBox

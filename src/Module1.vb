@@ -541,7 +541,7 @@ Partial Module Module1
                 Exit For
             End If
         Next
-        DrowAccuseChip(AccuseChip(Accuse.Witness, Num), PanelMark(Player).Image, ChipPos, HasChip)
+        DrawAccuseChip(AccuseChip(Accuse.Witness, Num), PanelMark(Player).Image, ChipPos, HasChip)
         AccuseChip(Accuse.Witness, Num).Visible = True
         FormPlay.Refresh()
 
@@ -590,7 +590,7 @@ Partial Module Module1
     ''' <summary>
     ''' BeClear wipes earlier marks, so pass True only for the first chip drawn into the box.
     ''' </summary>
-    Private Sub DrowAccuseChip(AccuseChip As PictureBox, Chip As Image, Position As Integer, BeClear As Boolean) 'チップを参考人に移動して描画
+    Private Sub DrawAccuseChip(AccuseChip As PictureBox, Chip As Image, Position As Integer, BeClear As Boolean) 'チップを参考人に移動して描画
         Dim g As Graphics = Graphics.FromImage(AccuseChip.Image)
         If BeClear Then g.Clear(Color.Transparent)
         g.DrawImage(Chip, Position, 0)
@@ -820,7 +820,7 @@ Partial Module Module1
                     For i = 1 To chinfo.Count
                         ' Chips are redrawn with each owner's image for that chip value, 100 px
                         ' apart from x = 50. i = 1 clears the old stacked marks first.
-                        DrowAccuseChip(AccuseChip(s, w), ChipImage(chinfo.Player, chinfo.Point(i)), 50 + (i - 1) * 100, i = 1)
+                        DrawAccuseChip(AccuseChip(s, w), ChipImage(chinfo.Player, chinfo.Point(i)), 50 + (i - 1) * 100, i = 1)
                     Next
                 Next
             End If
@@ -1222,7 +1222,7 @@ Partial Module Module1
         For i = 1 To 6
             PCont = FormPlay.Controls.Find("lblPlayer" & i.ToString, True)
             PanelPlayerName(i) = PCont(0)
-            PCont = FormPlay.Controls.Find("lblPont" & i.ToString, True)
+            PCont = FormPlay.Controls.Find("lblPoint" & i.ToString, True)
             PanelPoint(i) = PCont(0)
             PCont = FormPlay.Controls.Find("pctPlayerMark" & i.ToString, True)
             PanelMark(i) = PCont(0)
