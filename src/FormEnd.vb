@@ -32,7 +32,7 @@ Public Class FormEnd
     ''' Runs on every activation, not once, so each label's text is rebuilt from scratch rather than
     ''' appended to.
     ''' </summary>
-    Private Sub FormEnd_Shown(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub FormEnd_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Dim i, j As Integer
         Dim rank_place(6) As Integer
         Dim rank_text() As String = {"Winner", "2nd Place", "3rd Place", "4th Place", "5th Place"}

@@ -1,6 +1,6 @@
 Public Class FormSetUp
     Dim CmbAIs() As ComboBox, CmbBluffs() As ComboBox, ChkGuess() As CheckBox, CmbAims() As ComboBox, LblNames() As Label
-    Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub FormSetUp_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
 
         ' Fill the arrays first: setting CmbPlayerNum below raises SelectedIndexChanged, whose
         ' handler reads them.

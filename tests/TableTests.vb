@@ -160,13 +160,13 @@ Public Class TableTests
         GamePoint(3) = 2
         Dim Standings As New FormEnd
         Standings.Show()
-        Raise(Standings, "FormEnd_Shown", Standings)
+        Raise(Standings, "FormEnd_Activated", Standings)
         Dim Ranks = From Player In {1, 2, 3} Select Standings.Controls.Find("lblRank" & Player, True)(0).Text
         Assert.Equal({"2nd Place", "Winner", "Bottom"}, Ranks)
         GamePoint(1) = 9  'a higher total listed before the tie
         Point(3, 3).Criminal = 2
         GamePoint(3) = 5
-        Raise(Standings, "FormEnd_Shown", Standings)
+        Raise(Standings, "FormEnd_Activated", Standings)
         Assert.Equal({"Winner", "2nd Place", "Bottom"}, Ranks)
         Standings.Close()
     End Sub
