@@ -639,7 +639,7 @@ Partial Module Module1
     Private Function AI_Accuse(BotNo As Integer, Exclude As ExcludeInfo) As Accuse     '状況判断モードの告発
         Dim CriminalCount(7) As Integer
         Dim ComCase, MisCase As Integer
-        Dim ToTal_Case As Integer
+        Dim Total_Case As Integer
         Dim LowChip, HighChip As Integer
         Dim Max As Double = -100
         Dim Psbl As Double
@@ -658,11 +658,11 @@ Partial Module Module1
                 WithGuess.Count += 1
                 WithGuess.ExcludeSituation(WithGuess.Count) = Guessed.ExcludeSituation(Num)
             Next
-            ToTal_Case = CountCases(WithGuess, CriminalCount, ComCase, MisCase)
+            Total_Case = CountCases(WithGuess, CriminalCount, ComCase, MisCase)
             ' With no combination left an opponent bluffed, and the guess is dropped.
-            If ToTal_Case > 0 Then Exclude = WithGuess
+            If Total_Case > 0 Then Exclude = WithGuess
         End If
-        If ToTal_Case = 0 Then ToTal_Case = CountCases(Exclude, CriminalCount, ComCase, MisCase)
+        If Total_Case = 0 Then Total_Case = CountCases(Exclude, CriminalCount, ComCase, MisCase)
 
         UseBluff(BotNo) = (Turn = 1 AndAlso Rnd() < (Bluff_Level(BotNo) - 1) / 4)   'ブラフはラウンド最初の告発のみ
         If UseBluff(BotNo) Then
@@ -703,12 +703,12 @@ Partial Module Module1
         If AimTarget(BotNo) = 0 Then                                        'Point:期待得点が最大の参考人
             For s As Integer = 1 To 7
                 If SituationNum(s) > 0 Then
-                    Chip = If(CriminalCount(s) * 2 >= ToTal_Case, HighChip, LowChip)
+                    Chip = If(CriminalCount(s) * 2 >= Total_Case, HighChip, LowChip)
                     ' The expected score follows EndRound: the culprit pays the chip, plus 1 while
                     ' nobody has a chip on s; complicity pays half of it and misidentify costs it.
-                    Psbl = CriminalCount(s) / ToTal_Case * (Chip + If(ChipOnWitness(s, 1).Player = 0, 1, 0))
-                    If s = 2 Then Psbl += ComCase / ToTal_Case * Int(Chip / 2)
-                    If s = 6 Then Psbl -= MisCase / ToTal_Case * Chip
+                    Psbl = CriminalCount(s) / Total_Case * (Chip + If(ChipOnWitness(s, 1).Player = 0, 1, 0))
+                    If s = 2 Then Psbl += ComCase / Total_Case * Int(Chip / 2)
+                    If s = 6 Then Psbl -= MisCase / Total_Case * Chip
                     If Psbl > Max Then
                         Max = Psbl
                         AimTarget(BotNo) = s
@@ -717,7 +717,7 @@ Partial Module Module1
             Next
         End If
         AI_Accuse.Witness = AimTarget(BotNo)
-        AI_Accuse.Chip = If(CriminalCount(AimTarget(BotNo)) * 2 >= ToTal_Case, HighChip, LowChip)
+        AI_Accuse.Chip = If(CriminalCount(AimTarget(BotNo)) * 2 >= Total_Case, HighChip, LowChip)
     End Function
     ''' <summary>
     ''' Collects cards known not to be the hidden card of their witness. These are the open cards,
@@ -999,7 +999,7 @@ Partial Module Module1
     End Function
     ''' <summary>
     ''' Predicts which witness Player would accuse, given only the cards in Exclude, by expected
-    ''' score. Chip in the result is always 2. The ratios divide by ToTal_Case, so at least one
+    ''' score. Chip in the result is always 2. The ratios divide by Total_Case, so at least one
     ''' combination must survive Exclude for the scores to be usable.
     ''' </summary>
     Private Function Guess_Accuse(Player As Integer, Exclude As ExcludeInfo) As Accuse　        'Guess告発　戻り値の遮断点を返すために戻り値はAccuse()  
@@ -1007,9 +1007,9 @@ Partial Module Module1
         Dim J As Integer
         Dim J2 As Integer
         Dim ComCase, MisCase As Integer
-        Dim ToTal_Case As Integer = CountCases(Exclude, CriminalCount, ComCase, MisCase)
+        Dim Total_Case As Integer = CountCases(Exclude, CriminalCount, ComCase, MisCase)
         Dim Psbl(7) As Double
-        Dim Mike As Double
+        Dim P_Cri As Double
         Dim P_Com As Double
         Dim P_Mis As Double
         Dim Val As Double
@@ -1020,14 +1020,14 @@ Partial Module Module1
         Val = -100
         For s As Integer = 1 To 7
             If SituationNum(s) > 0 Then
-                Mike = CriminalCount(s) / ToTal_Case
+                P_Cri = CriminalCount(s) / Total_Case
                 If s = 2 Then
-                    P_Com = ComCase / ToTal_Case
+                    P_Com = ComCase / Total_Case
                 Else
                     P_Com = 0
                 End If
                 If s = 6 Then
-                    P_Mis = MisCase / ToTal_Case
+                    P_Mis = MisCase / Total_Case
                 Else
                     P_Mis = 0
                 End If
@@ -1051,11 +1051,11 @@ Partial Module Module1
                 End If
                 J2 = 2
                 ' The terms follow EndRound's scoring for a chip worth 2. The culprit pays the
-                ' chip plus 1 for the first placer (J). The accomplice pays Int(2) / 2 = 1.
+                ' chip plus 1 for the first placer (J). The accomplice pays 2 / 2 = 1.
                 ' Misidentify costs the chip, and J2 then subtracts the chip value. Example:
                 ' culprit in 40% of cases, first slot already taken, no complicity or misidentify
                 ' gives 0.4 × 2 − 2 = −1.2.
-                Psbl(s) = Mike * (J2 + J) + P_Com * Int(J2) / 2 - P_Mis * J2 - J2 - MChipCnt
+                Psbl(s) = P_Cri * (J2 + J) + P_Com * J2 / 2 - P_Mis * J2 - J2 - MChipCnt
                 If Val < Psbl(s) Then
                     Val = Psbl(s)
                     RtnVar.Witness = s
@@ -1076,7 +1076,7 @@ Partial Module Module1
         Dim bCom, bMis As Boolean  'RtnVarにセットは使い難い
         Dim J1, J2 As Integer
         Dim RtnCriminal As Integer
-        Dim ToTal_Case As Integer = 0
+        Dim Total_Case As Integer = 0
         ComCase = 0
         MisCase = 0
         For J1 = 1 To 7
@@ -1105,7 +1105,7 @@ Partial Module Module1
                 CriminalCount(RtnCriminal) += 1
                 If bCom Then ComCase += 1
                 If bMis Then MisCase += 1
-                ToTal_Case += 1
+                Total_Case += 1
             End If
 
             For J1 = 1 To 7
@@ -1120,7 +1120,7 @@ Partial Module Module1
             Next
 
         Loop Until J1 > 7 And CaseIdx(7) = 1
-        Return ToTal_Case
+        Return Total_Case
     End Function
     Private Sub Guess_Check(Player As Integer, Situation() As SituationInfo, Handlist As List(Of GuessHand))
         Dim Idx As Integer
