@@ -502,7 +502,7 @@ Partial Module Module1
     Public Sub PlayPhase2(Player As Integer)       '告発実行
         Dim Sit As Integer
         Dim Accuse As Accuse
-        Dim HasChip As Boolean
+        Dim NewSlot As Boolean
         Dim Num As Integer
         If Player = 1 Then
             Accuse = SelectAccuse
@@ -529,7 +529,7 @@ Partial Module Module1
                 ChipOnWitness(Accuse.Witness, Num).Point(1) = Accuse.Chip               　          '使ったチップカードの点数を記録
                 ChipOnWitness(Accuse.Witness, Num).Count = 1                                  'ChipOnWitnessをインクリメント　
                 ChipPos = 100　　　　　　　　　　　　　　　　　　　　　　　　　　　　　     'AccuseChip上のx座標
-                HasChip = True
+                NewSlot = True
                 Exit For
             ElseIf Owner = Player Then                                                 '【チップを追加】自分のチップの上に追加
                 ChipOnWitness(Accuse.Witness, Num).Count += 1                           　                'ChipOnWitnessをインクリメント　　
@@ -537,11 +537,11 @@ Partial Module Module1
                 ' Stacked chips are drawn 50 px apart on the existing image, e.g. the third chip
                 ' at x = 200. Only a new slot clears the image first.
                 ChipPos = 100 + (ChipOnWitness(Accuse.Witness, Num).Count - 1) * 50         'AccuseChip上のx座標
-                HasChip = False
+                NewSlot = False
                 Exit For
             End If
         Next
-        DrawAccuseChip(AccuseChip(Accuse.Witness, Num), PanelMark(Player).Image, ChipPos, HasChip)
+        DrawAccuseChip(AccuseChip(Accuse.Witness, Num), PanelMark(Player).Image, ChipPos, NewSlot)
         AccuseChip(Accuse.Witness, Num).Visible = True
         FormPlay.Refresh()
 
@@ -560,8 +560,8 @@ Partial Module Module1
 
     End Sub
     Private Sub MoveCard(Player As Integer, Witness As Integer)     '所有のカード上に来る状況証拠カードを移動開始位置に表示
-        Dim CardSize As Integer = 50
-        Dim Slip As Integer = 1
+        Dim FrameCount As Integer = 50
+        Dim FrameWait As Integer = 1
         Dim dmy As PictureBox = FormPlay.pctDmyCard
         Dim sCard As PictureBox = PlaySituationCard(Player)
         Dim sPos As Drawing.Point = FormPlay.PointToClient(sCard.PointToScreen(sCard.ClientRectangle.Location))
@@ -577,12 +577,12 @@ Partial Module Module1
         ' Moves a duplicate card in linear steps from the played card to the open slot, 50 frames
         ' at 1 ms each on the UI thread. Example: from x = 100 to x = 600, frame 10 is at 100 + 10
         ' × 500 / 50 = 200.
-        For c As Integer = 1 To CardSize
-            dmy.Left = sPos.X + c * (oPos.X - sPos.X) / CardSize
-            dmy.Top = sPos.Y + c * (oPos.Y - sPos.Y) / CardSize
-            dmy.Height = sSize.Height + c * (oSize.Height - sSize.Height) / CardSize
-            dmy.Width = sSize.Width + c * (oSize.Width - sSize.Width) / CardSize
-            System.Threading.Thread.Sleep(Slip)
+        For c As Integer = 1 To FrameCount
+            dmy.Left = sPos.X + c * (oPos.X - sPos.X) / FrameCount
+            dmy.Top = sPos.Y + c * (oPos.Y - sPos.Y) / FrameCount
+            dmy.Height = sSize.Height + c * (oSize.Height - sSize.Height) / FrameCount
+            dmy.Width = sSize.Width + c * (oSize.Width - sSize.Width) / FrameCount
+            System.Threading.Thread.Sleep(FrameWait)
             dmy.Refresh()
         Next
         dmy.Visible = False
@@ -888,7 +888,7 @@ Partial Module Module1
         Dim Guess As Boolean
         Dim exflg As Boolean = False
         Dim CardList As New List(Of GuessSituation)
-        Dim Prtplist As New List(Of GuessHand)
+        Dim HandList As New List(Of GuessHand)
         Dim InfoFound As Boolean
         Dim Num As Integer
         Dim StIdx As Integer
@@ -897,7 +897,7 @@ Partial Module Module1
         RtnVar.Count = 0
         RtnVar.ExcludeSituation = New SituationInfo(32) {}
         For pe As Integer = 1 To PlayerNum                                                                                       '手順としては省略可
-            Prtplist = New List(Of GuessHand)
+            HandList = New List(Of GuessHand)
             For i As Integer = 0 To 3
                 psh(i) = New SituationInfo
             Next
@@ -925,7 +925,7 @@ Partial Module Module1
                     Next
                     If InfoFound Then Continue For
                     If HandIndex(Player).Count < 2 Then                                                            '手元にカードが1枚の場合、⑨へ置く
-                        Guess_Check(Player, psh, Prtplist)
+                        Guess_Check(Player, psh, HandList)
                     Else
                         psh(2).Witness = PlayerHand(Player, HandIndex(Player)(1)).Witness　
                         ' When two cards share a witness, the second identity starts above the
@@ -946,7 +946,7 @@ Partial Module Module1
                             Next
                             If InfoFound Then Continue For
                             If HandIndex(Player).Count < 3 Then                                                             '手元にカードが2枚の場合、⑧へ置く
-                                Guess_Check(Player, psh, Prtplist)
+                                Guess_Check(Player, psh, HandList)
                             Else
                                 psh(3).Witness = PlayerHand(Player, HandIndex(Player)(2)).Witness　
                                 If psh(3).Witness = psh(2).Witness Then
@@ -964,7 +964,7 @@ Partial Module Module1
                                         End If
                                     Next
                                     If Not InfoFound Then
-                                        Guess_Check(Player, psh, Prtplist)                                         　　　　　　　　　  '３枚目から対象にガードを掛けるのは省略 
+                                        Guess_Check(Player, psh, HandList)                                         　　　　　　　　　  '３枚目から対象にガードを掛けるのは省略 
                                     End If
                                 Next
 
@@ -972,11 +972,11 @@ Partial Module Module1
                         Next
                     End If
                 Next
-                If Prtplist.Count > 0 Then
+                If HandList.Count > 0 Then
                     For i = 1 To 3
                         Guess = True                                                                        '確定している場合はExcludeに追加
-                        psh(i) = Prtplist(0).Situation(i)
-                        For Each Gh As GuessHand In Prtplist
+                        psh(i) = HandList(0).Situation(i)
+                        For Each Gh As GuessHand In HandList
                             If Not Gh.Situation(i).Equals(psh(i)) Then
                                 Guess = False
                                 Exit For
@@ -1125,20 +1125,20 @@ Partial Module Module1
     Private Sub Guess_Check(Player As Integer, Situation() As SituationInfo, Handlist As List(Of GuessHand))
         Dim Idx As Integer
         Dim Witness As Integer
-        Dim Exket As New ExcludeInfo
+        Dim WithHand As New ExcludeInfo
         Dim Gh As New GuessHand
         ReDim Gh.Situation(3)
         ' Assigning the structure copies Count but shares the ExcludeSituation array. The added
         ' cards are therefore written into LastOpenCard(Player)'s array past its own Count.
         ' LastOpenCard keeps its Count, so readers that stop at Count do not see them.
-        Exket = LastOpenCard(Player)
+        WithHand = LastOpenCard(Player)
         For Idx = 0 To 3
             If Situation(Idx).Witness > 0 Then
-                Exket.Count += 1
-                Exket.ExcludeSituation(Exket.Count) = Situation(Idx)
+                WithHand.Count += 1
+                WithHand.ExcludeSituation(WithHand.Count) = Situation(Idx)
             End If
         Next
-        Witness = Guess_Accuse(Player, Exket).Witness
+        Witness = Guess_Accuse(Player, WithHand).Witness
         ' The hand is kept only if the player would have made the same accusation holding it.
         If LastAccuse(Player).Witness = Witness Then
             For Idx = 1 To 3
