@@ -836,42 +836,42 @@ Partial Module Module1
         Dim Misidentify As Boolean
         ' HideSituation holds the true identity for each witness.
         Dim Determine As Integer = JudgeCriminal(HideSituation, Complicity, Misidentify)
-        Dim Point As Integer
+        Dim ChipTotal As Integer
         ' Slots with no chip have Player 0 and add 0, so index 0 of Point and GamePoint takes
         ' these entries.
         For s = 1 To 6
-            Point = 0
+            ChipTotal = 0
             For c As Integer = 1 To ChipOnWitness(Determine, s).Count
-                Point += ChipOnWitness(Determine, s).Point(c)
+                ChipTotal += ChipOnWitness(Determine, s).Point(c)
             Next
             ' Assignment is enough because a player holds at most one slot per witness. Round
             ' indexes the second dimension of Point, which covers rounds 1 to 3.
-            Module1.Point(ChipOnWitness(Determine, s).Player, Round).Criminal = Point
-            GamePoint(ChipOnWitness(Determine, s).Player) += Point
+            Point(ChipOnWitness(Determine, s).Player, Round).Criminal = ChipTotal
+            GamePoint(ChipOnWitness(Determine, s).Player) += ChipTotal
         Next
         ' The first placer on the culprit gets 1 extra point.
-        Module1.Point(ChipOnWitness(Determine, 1).Player, Round).CriminalFirst = 1
+        Point(ChipOnWitness(Determine, 1).Player, Round).CriminalFirst = 1
         GamePoint(ChipOnWitness(Determine, 1).Player) += 1
         If Complicity Then
             For s = 1 To 6                                                                                      '共犯者がいる場合
-                Point = 0
+                ChipTotal = 0
                 For c As Integer = 1 To ChipOnWitness(2, s).Count
-                    Point += ChipOnWitness(2, s).Point(c)
+                    ChipTotal += ChipOnWitness(2, s).Point(c)
                 Next
                 ' The accomplice pays half its chip total, rounded down, e.g. Int(5 / 2) = 2.
-                Module1.Point(ChipOnWitness(2, s).Player, Round).Complicity = Int(Point / 2)
-                GamePoint(ChipOnWitness(2, s).Player) += Int(Point / 2)
+                Point(ChipOnWitness(2, s).Player, Round).Complicity = Int(ChipTotal / 2)
+                GamePoint(ChipOnWitness(2, s).Player) += Int(ChipTotal / 2)
             Next
         End If
         If Misidentify Then
             For s = 1 To 6                                                                               '誤認力がある場合
-                Point = 0
+                ChipTotal = 0
                 For c As Integer = 1 To ChipOnWitness(6, s).Count
-                    Point += ChipOnWitness(6, s).Point(c)
+                    ChipTotal += ChipOnWitness(6, s).Point(c)
                 Next
                 ' Stored as a negative number so the round table shows it as a loss.
-                Module1.Point(ChipOnWitness(6, s).Player, Round).Misidentify = Point * -1
-                GamePoint(ChipOnWitness(6, s).Player) -= Point
+                Point(ChipOnWitness(6, s).Player, Round).Misidentify = ChipTotal * -1
+                GamePoint(ChipOnWitness(6, s).Player) -= ChipTotal
             Next
         End If
         FormPlay.lblMSG.Text = "犯人は " & WitnessName(Determine) & " です！「次へ」をクリックして下さい。"
